@@ -13,11 +13,12 @@ Public Class Form1
         Do
             materia = InputBox("inserisci materia")
             'passaggio da stringa a numero
-            voto = InputBox("inserisci voto")
+            Do
+            Loop Until Decimal.TryParse(InputBox("inserisci voto"), voto)
             SommaVoti = SommaVoti + voto
             i = i + 1
             risposta = InputBox("Vuoi continuare ? SI/NO")
-        Loop While risposta <> "no"
+        Loop While LCase(risposta) <> "no"
         ' The Do body always runs at least once, so i is at least 1 here and the divisor is never
         ' zero.
         media = SommaVoti / i
@@ -39,11 +40,12 @@ Public Class Form1
         Do
             materia = InputBox("inserisci materia")
             'passaggio da stringa a numero
-            voto = InputBox("inserisci voto")
+            Do
+            Loop Until Decimal.TryParse(InputBox("inserisci voto"), voto)
             SommaVoti = SommaVoti + voto
             i = i + 1
             risposta = InputBox("Elenco finito - SI/NO")
-        Loop Until risposta <> "no"
+        Loop Until LCase(risposta) <> "no"
         media = SommaVoti / i
         MsgBox(" La Media è…." & media)
         PictureBox3.Visible = False
@@ -63,10 +65,11 @@ Public Class Form1
         ' The first answer is read before the test, so an immediate "no" skips the body and leaves
         ' i at 0.
         risposta = InputBox("Vuoi continuare ? SI/NO")
-        While risposta <> "no"
+        While LCase(risposta) <> "no"
             materia = InputBox("inserisci materia")
             'passaggio da stringa a numero
-            voto = InputBox("inserisci voto")
+            Do
+            Loop Until Decimal.TryParse(InputBox("inserisci voto"), voto)
             SommaVoti = SommaVoti + voto
             i = i + 1
             risposta = InputBox("Vuoi continuare ? SI/NO")
@@ -94,12 +97,13 @@ Public Class Form1
         Dim voto, SommaVoti, media As Decimal
         Dim i As Integer = 0
         risposta = InputBox("Elenco finito -  SI/NO")
-        ' The body runs only while the answer is exactly "no", that is, while the list is not
+        ' The body runs only while the answer is "no" in any case, that is, while the list is not
         ' finished.
-        While risposta = "no"
+        While LCase(risposta) = "no"
             materia = InputBox("inserisci materia")
             'passaggio da stringa a numero
-            voto = InputBox("inserisci voto")
+            Do
+            Loop Until Decimal.TryParse(InputBox("inserisci voto"), voto)
             SommaVoti = SommaVoti + voto
             i = i + 1
             risposta = InputBox("ELenco finito - SI/NO")

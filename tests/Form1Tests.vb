@@ -65,7 +65,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PostTestWhileTrueRepeatsUntilNo()
-        Press("Button1", "italiano", "7", "si", "storia", "8", "no")
+        Press("Button1", "italiano", "7", "si", "storia", "otto", "8", "no")
         Assert.Equal({"inserisci materia", "inserisci voto", "Vuoi continuare ? SI/NO"}, prompts.Take(3))
         Assert.Equal({" La Media è….7.5"}, messages)
         Assert.All(shown, Sub(name) Assert.Equal("PictureBox2", name))
@@ -73,7 +73,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PostTestWhileFalseRepeatsWhileTheListIsNotFinished()
-        Press("Button2", "italiano", "7", "no", "storia", "8", "si")
+        Press("Button2", "italiano", "7", "no", "storia", "", "8", "si")
         Assert.Equal("Elenco finito - SI/NO", prompts(2))
         Assert.Equal({" La Media è….7.5"}, messages)
         Assert.All(shown, Sub(name) Assert.Equal("PictureBox3", name))
@@ -95,12 +95,13 @@ Public Class Form1Tests
         Assert.All(shown, Sub(name) Assert.Equal("PictureBox5", name))
     End Sub
 
-    ' Once the body of a pre-test loop has run, the average covers every grade.
+    ' Once the body of a pre-test loop has run, the average covers every grade, and a grade
+    ' that is not a number is asked again.
     <Theory>
     <InlineData("Button3", "si", "no")>
     <InlineData("Button4", "no", "si")>
     Public Sub PreTestLoopsAverageTheGradesOnceTheBodyRuns(button As String, goOn As String, done As String)
-        Press(button, goOn, "italiano", "7", goOn, "storia", "8", done)
+        Press(button, goOn, "italiano", "7", goOn, "storia", "otto", "8", done)
         Assert.Equal({" La Media è….7.5"}, messages)
     End Sub
 End Class
